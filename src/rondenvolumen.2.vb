@@ -198,7 +198,7 @@ Partial Public Class rondenvolumen
 
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         Dim z1, z2, z24, z3, z36, z4, ez, z5, ez2, z6, ez3 As Double
         z1 = TextBox25.Text
         z2 = TextBox26.Text
@@ -249,7 +249,7 @@ Partial Public Class rondenvolumen
 
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         Me.Close()
         Dim rundenflaeche As New rondenflaeche
         rundenflaeche.Show()

@@ -183,7 +183,7 @@ Partial Public Class rondenvolumen
 
         If CDbl(Label40.Text) = 0 Then
             Label95.Text = "0.00"
-            Label105.Text = "0.00"
+            Label103.Text = "0.00"
             Label285.Text = "0.00"
             Label286.Text = "0.00"
 
