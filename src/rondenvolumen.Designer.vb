@@ -522,7 +522,7 @@ Partial Class rondenvolumen
         Me.Label49.Location = New System.Drawing.Point(43, 126)
         Me.Label49.Name = "Label49"
         Me.Label49.Size = New System.Drawing.Size(64, 20)
-        Me.Label49.Text = "leer"
+        Me.Label49.Text = "berechnet"
         '
         'Label364
         '
