@@ -123,6 +123,64 @@ Partial Public Class rondenflaeche
         End If
     End Sub
 
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        'Kegel: Mantellinie l aus h und d, dann Mantelfläche
+        Dim h, d, l, A As Double
+        h = TextBox1.Text
+        d = TextBox3.Text
+        l = Math.Sqrt(h * h + d * d / 4)
+        TextBox2.Text = Format(l, "####0.00")
+        A = l * d * 22 / 14
+        Label13.Text = Format(A, "####0.00")
+        Label16.Text = Format(A / 100, "####0.00")
+        Label94.Text = Label13.Text
+        Label102.Text = Label16.Text
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        'Zylinder: Mantelfläche
+        Dim h, d, A As Double
+        h = TextBox4.Text
+        d = TextBox5.Text
+        A = d * h * 22 / 7
+        Label25.Text = Format(A, "####0.00")
+        Label28.Text = Format(A / 100, "####0.00")
+        Label93.Text = Label25.Text
+        Label101.Text = Label28.Text
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        'Kegelstumpf: Mantellinie l aus h, d und D, dann Mantelfläche
+        Dim h, d, DG, l, A As Double
+        h = TextBox6.Text
+        d = TextBox8.Text
+        DG = TextBox9.Text
+        l = Math.Sqrt(h * h + ((DG - d) / 2) ^ 2)
+        TextBox7.Text = Format(l, "####0.00")
+        A = l * (d + DG) * 22 / 14
+        Label40.Text = Format(A, "####0.00")
+        Label43.Text = Format(A / 100, "####0.00")
+        Label95.Text = Label40.Text
+        Label103.Text = Label43.Text
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        'Startseite
+        Me.Close()
+        Dim NewForm As New Form1
+        NewForm.Show()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        'Gewicht einer Ronde
+        Dim neuform As New rondenvolumen
+        neuform.Show()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Close()
+    End Sub
+
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         'Nullstellen als Summanden zulassen
         If Label49.Text = "leer" Then
