@@ -84,4 +84,16 @@ Module modul1
     ''' </summary>
     Public pts(12) As Integer
 
+    ''' <summary>
+    ''' Hands a web or mail address to the desktop's opener. Mono's Process.Start(address) fails
+    ''' for every URL, so on Unix the address goes to xdg-open.
+    ''' </summary>
+    Public Sub Aufrufen(ByVal adresse As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", """" & adresse & """")
+        Else
+            Process.Start(adresse)
+        End If
+    End Sub
+
 End Module
