@@ -3323,7 +3323,7 @@ Partial Class rondenvolumen
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1303, 1153)
+        Me.ClientSize = New System.Drawing.Size(1000, 700)
         Me.Controls.Add(Me.Label259)
         Me.Controls.Add(Me.Label550)
         Me.Controls.Add(Me.Label251)
