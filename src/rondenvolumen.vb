@@ -132,8 +132,8 @@ Partial Public Class rondenvolumen
         If CDbl(Label25.Text) = 0 Then
             Label93.Text = "0.00"
             Label101.Text = "0.00"
-            Label318.Text = "0.00"
-            Label319.Text = "0.00"
+            Label275.Text = "0.00"
+            Label276.Text = "0.00"
 
         End If
 
