@@ -402,8 +402,9 @@ Partial Public Class rondenvolumen
         ' Oberes Volumen zurück
         Dim v, s1, n As Double
 
-        If (CDbl(TextBox42.Text)) = 0.001 Then
+        If (CDbl(TextBox42.Text)) <= 0.001 Then
             MsgBox("Bitte Blechdicke eingeben")
+            Exit Sub
 
         Else
 

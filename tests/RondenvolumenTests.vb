@@ -77,11 +77,14 @@ Public Class RondenvolumenTests
     Public Sub DurchmesserZurueckAusDenSummenWennNichtsEingegeben()
         Setze(f, "TextBox13", "1", "TextBox34", "7,857")
         Klick(f, "Button11")
-        Assert.Equal({"Bitte Flächenwert eingeben", "Bitte Blechdicke eingeben", "Bitte Volumenwert eingeben"}, MitMsgBox(Sub()
-                                                                                                                             Klick(f, "Button9")
-                                                                                                                             Klick(f, "Button10")
-                                                                                                                         End Sub))
-        Assert.Equal({"100", "11,3", "7,86"}, {Txt(f, "TextBox11"), Txt(f, "Label70"), Txt(f, "TextBox12")})
+        Assert.Equal({"Bitte Flächenwert eingeben", "Bitte Blechdicke eingeben"}, MitMsgBox(Sub()
+                                                                                                Klick(f, "Button9")
+                                                                                                Klick(f, "Button10")
+                                                                                            End Sub))
+        Assert.Equal({"100", "11,3", "Volumen in cm³"}, {Txt(f, "TextBox11"), Txt(f, "Label70"), Txt(f, "TextBox12")})
+        Setze(f, "TextBox42", "1")
+        Assert.Equal({"Bitte Volumenwert eingeben"}, MitMsgBox(Sub() Klick(f, "Button10")))
+        Assert.Equal({"7,86", "100"}, {Txt(f, "TextBox12"), Txt(f, "Label71")})
     End Sub
 
     <Fact>
