@@ -54,8 +54,7 @@ Public Class Form1
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If IsPrinter() = False Then
-            ' 48 is the exclamation icon style.
-            MsgBox(" kein Drucker an!", 48)
+            MsgBox(" kein Drucker an!", MsgBoxStyle.Exclamation)
         Else
             MsgBox("Drucker vorhanden")
 

@@ -15,7 +15,7 @@ Public Class Form10
             Exit Sub
         End If
         If Form1.IsPrinter() = False Then
-            MsgBox(" kein Drucker an!", 48)
+            MsgBox(" kein Drucker an!", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
         zeilen = IO.File.ReadAllLines(TextBox1.Text)
