@@ -303,7 +303,7 @@ Partial Public Class rondenflaeche
     End Sub
 
     Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
-        Dim seiten, seite, DI, inhalt, t As Double
+        Dim seiten, seite, DI, t As Double
         seite = TextBox20.Text
         seiten = TextBox21.Text
         ' Label150 is only ever hidden here, never shown again.
@@ -318,7 +318,7 @@ Partial Public Class rondenflaeche
     End Sub
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
-        Dim DI, t, LOR, INHALT As Double
+        Dim DI, t, INHALT As Double
         DI = TextBox22.Text
         t = DI / 2
         TextBox24.Text = Format(t, "###0.#")
@@ -331,7 +331,7 @@ Partial Public Class rondenflaeche
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
 
 
-        Dim LOR, t, UMFANG, INHALT, SETI, FUM1, FUM2 As Double
+        Dim LOR, t, INHALT, SETI As Double
 
         LOR = TextBox23.Text
         t = TextBox24.Text

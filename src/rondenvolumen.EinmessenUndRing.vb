@@ -199,7 +199,7 @@ Partial Public Class rondenvolumen
     End Sub
 
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
-        Dim z1, z2, z24, z3, z36, z4, ez, z5, ez2, z6, ez3 As Double
+        Dim z1, z2, z24, z3, z4, ez, z5, ez2, z6, ez3 As Double
         z1 = TextBox25.Text
         z2 = TextBox26.Text
         z24 = 22 * z1 * z1 / 28
@@ -258,7 +258,7 @@ Partial Public Class rondenvolumen
     'Rechnen Q2
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
 
-        Dim z40, z41, z42, z43 As Double
+        Dim z40, z41, z42 As Double
         z40 = TextBox20.Text
         z41 = TextBox21.Text
         z42 = TextBox28.Text
