@@ -353,9 +353,8 @@ Partial Public Class rondenflaeche
     End Sub
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
-        ' PI holds each derived diameter, not the constant; every share is converted back with
-        ' Sqrt(28·A/22).
-        Dim grund, seite, DI, PI, flaeche As Double
+        ' Every share is converted back to a diameter with Sqrt(28·A/22).
+        Dim grund, eingabe, liste, durchmesser, flaeche As Double
 
         ' Reads values written by Button11, Button8 and Button9; if those labels still hold
         ' non-numeric text the conversions throw.
@@ -369,64 +368,64 @@ Partial Public Class rondenflaeche
         Label206.Text = Label128.Text
         Label215.Text = Label131.Text
 
-        DI = Label206.Text
-        Label212.Text = Format(DI, "###0.#")
+        liste = Label206.Text
+        Label212.Text = Format(liste, "###0.#")
         're-use like above
         Label224.Text = CDbl(TextBox11.Text)
         Label233.Text = Label70.Text
 
-        seite = Label224.Text
-        Label228.Text = Format(seite, "###0.#")
+        eingabe = Label224.Text
+        Label228.Text = Format(eingabe, "###0.#")
 
         'grundfläche variable und rechnung folgt
         flaeche = grund / Label184.Text
-        PI = Math.Sqrt(28 * flaeche / 22)
-        Label185.Text = Format(PI, "###0.0")
+        durchmesser = Math.Sqrt(28 * flaeche / 22)
+        Label185.Text = Format(durchmesser, "###0.0")
         flaeche = grund / Label186.Text
-        PI = Math.Sqrt(28 * flaeche / 22)
-        Label187.Text = Format(PI, "###0.0")
+        durchmesser = Math.Sqrt(28 * flaeche / 22)
+        Label187.Text = Format(durchmesser, "###0.0")
         flaeche = grund / Label188.Text
-        PI = Math.Sqrt(28 * flaeche / 22)
-        Label189.Text = Format(PI, "###0.0")
+        durchmesser = Math.Sqrt(28 * flaeche / 22)
+        Label189.Text = Format(durchmesser, "###0.0")
         flaeche = grund / Label190.Text
-        PI = Math.Sqrt(28 * flaeche / 22)
-        Label191.Text = Format(PI, "###0.0")
+        durchmesser = Math.Sqrt(28 * flaeche / 22)
+        Label191.Text = Format(durchmesser, "###0.0")
         flaeche = grund / Label192.Text
-        PI = Math.Sqrt(28 * flaeche / 22)
-        Label193.Text = Format(PI, "###0.0")
+        durchmesser = Math.Sqrt(28 * flaeche / 22)
+        Label193.Text = Format(durchmesser, "###0.0")
 
-        ' DI is the length total from Label128, and these results are shown ×10.
-        flaeche = DI / Label184.Text
-        PI = Math.Sqrt(28 * flaeche / 22)
-        Label214.Text = Format(10 * PI, "###0.0")
-        flaeche = DI / Label186.Text
-        PI = Math.Sqrt(28 * flaeche / 22)
-        Label216.Text = Format(10 * PI, "###0.0")
-        flaeche = DI / Label188.Text
-        PI = Math.Sqrt(28 * flaeche / 22)
-        Label217.Text = Format(10 * PI, "###0.0")
-        flaeche = DI / Label190.Text
-        PI = Math.Sqrt(28 * flaeche / 22)
-        Label218.Text = Format(10 * PI, "###0.0")
-        flaeche = DI / Label192.Text
-        PI = Math.Sqrt(28 * flaeche / 22)
-        Label219.Text = Format(10 * PI, "###0.0")
+        ' liste is the length total from Label128, and these results are shown ×10.
+        flaeche = liste / Label184.Text
+        durchmesser = Math.Sqrt(28 * flaeche / 22)
+        Label214.Text = Format(10 * durchmesser, "###0.0")
+        flaeche = liste / Label186.Text
+        durchmesser = Math.Sqrt(28 * flaeche / 22)
+        Label216.Text = Format(10 * durchmesser, "###0.0")
+        flaeche = liste / Label188.Text
+        durchmesser = Math.Sqrt(28 * flaeche / 22)
+        Label217.Text = Format(10 * durchmesser, "###0.0")
+        flaeche = liste / Label190.Text
+        durchmesser = Math.Sqrt(28 * flaeche / 22)
+        Label218.Text = Format(10 * durchmesser, "###0.0")
+        flaeche = liste / Label192.Text
+        durchmesser = Math.Sqrt(28 * flaeche / 22)
+        Label219.Text = Format(10 * durchmesser, "###0.0")
 
-        flaeche = seite / Label184.Text
-        PI = Math.Sqrt(28 * flaeche / 22)
-        Label232.Text = Format(PI, "###0.0")
-        flaeche = seite / Label186.Text
-        PI = Math.Sqrt(28 * flaeche / 22)
-        Label234.Text = Format(PI, "###0.0")
-        flaeche = seite / Label188.Text
-        PI = Math.Sqrt(28 * flaeche / 22)
-        Label235.Text = Format(PI, "###0.0")
-        flaeche = seite / Label190.Text
-        PI = Math.Sqrt(28 * flaeche / 22)
-        Label236.Text = Format(PI, "###0.0")
-        flaeche = seite / Label192.Text
-        PI = Math.Sqrt(28 * flaeche / 22)
-        Label237.Text = Format(PI, "###0.0")
+        flaeche = eingabe / Label184.Text
+        durchmesser = Math.Sqrt(28 * flaeche / 22)
+        Label232.Text = Format(durchmesser, "###0.0")
+        flaeche = eingabe / Label186.Text
+        durchmesser = Math.Sqrt(28 * flaeche / 22)
+        Label234.Text = Format(durchmesser, "###0.0")
+        flaeche = eingabe / Label188.Text
+        durchmesser = Math.Sqrt(28 * flaeche / 22)
+        Label235.Text = Format(durchmesser, "###0.0")
+        flaeche = eingabe / Label190.Text
+        durchmesser = Math.Sqrt(28 * flaeche / 22)
+        Label236.Text = Format(durchmesser, "###0.0")
+        flaeche = eingabe / Label192.Text
+        durchmesser = Math.Sqrt(28 * flaeche / 22)
+        Label237.Text = Format(durchmesser, "###0.0")
 
     End Sub
 
@@ -435,7 +434,7 @@ Partial Public Class rondenflaeche
     End Sub
 
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
-        Dim DIAM, HEIGHT, INHALT, VOL, FLAECHE, PI As Double
+        Dim DIAM, HEIGHT, INHALT, VOL, DURCHMESSER As Double
 
         DIAM = TextBox25.Text
         HEIGHT = TextBox26.Text
@@ -444,33 +443,32 @@ Partial Public Class rondenflaeche
         VOL = HEIGHT * INHALT
         Label243.Text = Format(VOL, "###0.0")
 
-        FLAECHE = Label246.Text
         ' The volume is split by each label's divisor and every share is turned back into a
         ' diameter below.
-        Dim ug As Double = VOL / FLAECHE
-        Dim nnh As Double = VOL / Label247.Text
-        Dim nnh3 As Double = VOL / Label248.Text
-        Dim nnh4 As Double = VOL / Label249.Text
-        Dim nnh5 As Double = VOL / Label250.Text
-        Dim nnh6 As Double = VOL / Label251.Text
+        Dim FLAECHE1 As Double = VOL / Label246.Text
+        Dim FLAECHE2 As Double = VOL / Label247.Text
+        Dim FLAECHE3 As Double = VOL / Label248.Text
+        Dim FLAECHE4 As Double = VOL / Label249.Text
+        Dim FLAECHE5 As Double = VOL / Label250.Text
+        Dim FLAECHE6 As Double = VOL / Label251.Text
 
-        PI = Math.Sqrt(28 * ug / 22)
-        Label254.Text = Format(PI, "###0.0")
+        DURCHMESSER = Math.Sqrt(28 * FLAECHE1 / 22)
+        Label254.Text = Format(DURCHMESSER, "###0.0")
 
-        PI = Math.Sqrt(28 * nnh / 22)
-        Label255.Text = Format(PI, "###0.0")
+        DURCHMESSER = Math.Sqrt(28 * FLAECHE2 / 22)
+        Label255.Text = Format(DURCHMESSER, "###0.0")
 
-        PI = Math.Sqrt(28 * nnh3 / 22)
-        Label256.Text = Format(PI, "###0.0")
+        DURCHMESSER = Math.Sqrt(28 * FLAECHE3 / 22)
+        Label256.Text = Format(DURCHMESSER, "###0.0")
 
-        PI = Math.Sqrt(28 * nnh4 / 22)
-        Label257.Text = Format(PI, "###0.0")
+        DURCHMESSER = Math.Sqrt(28 * FLAECHE4 / 22)
+        Label257.Text = Format(DURCHMESSER, "###0.0")
 
-        PI = Math.Sqrt(28 * nnh5 / 22)
-        Label258.Text = Format(PI, "###0.0")
+        DURCHMESSER = Math.Sqrt(28 * FLAECHE5 / 22)
+        Label258.Text = Format(DURCHMESSER, "###0.0")
 
-        PI = Math.Sqrt(28 * nnh6 / 22)
-        Label259.Text = Format(PI, "###0.0")
+        DURCHMESSER = Math.Sqrt(28 * FLAECHE6 / 22)
+        Label259.Text = Format(DURCHMESSER, "###0.0")
 
     End Sub
 
