@@ -66,7 +66,7 @@ Partial Public Class rondenvolumen
         Dim g As Double
 
 
-        Dim spezw = (CDbl(TextBox30.Text))
+        Dim spezw = CDbl(TextBox30.Text)
         Label353.Text = Format(spezw, "####0.#")
         a = CDbl(TextBox1.Text)
         c = CDbl(TextBox3.Text)
@@ -74,7 +74,7 @@ Partial Public Class rondenvolumen
         ' b is the hypotenuse of a and half of c; for a = 3, c = 8 it gives sqrt(9 + 16) = 5.
         b = Math.Sqrt(a * a + (c * c) / 4)
         TextBox2.Enabled = True
-        TextBox2.Text = Format((b), "####0.00")
+        TextBox2.Text = Format(b, "####0.00")
         ' This reads b back from TextBox2, so the area uses b rounded to two decimals. 22/14
         ' approximates pi/2; b = 5, c = 8 gives 62.86.
         d = CDbl(TextBox2.Text) * CDbl(TextBox3.Text) * 22 / 14
@@ -109,7 +109,7 @@ Partial Public Class rondenvolumen
 
         Dim d As Double, h As Double, f As Double, g As Double
 
-        Dim spezw = (CDbl(TextBox29.Text))
+        Dim spezw = CDbl(TextBox29.Text)
         Label352.Text = Format(spezw, "####0.#")
         ' 22/7 approximates pi, so d is pi times the product of the two inputs.
         d = CDbl(TextBox4.Text) * CDbl(TextBox5.Text) * 22 / 7
@@ -148,7 +148,7 @@ Partial Public Class rondenvolumen
         Dim g As Double
         Dim h As Double
         Dim i As Double
-        Dim spezw = (CDbl(TextBox31.Text))
+        Dim spezw = CDbl(TextBox31.Text)
         Label354.Text = Format(spezw, "####0.#")
 
         d = CDbl(TextBox6.Text)
@@ -159,10 +159,10 @@ Partial Public Class rondenvolumen
         ' 4, f = 10, g = 16 gives k = 5.
         k = Math.Sqrt(d * d + 0.5 * (g - f) * (0.5 * (g - f)))
         TextBox7.Enabled = True
-        TextBox7.Text = Format((k), "####0.00")
+        TextBox7.Text = Format(k, "####0.00")
         ' 22/14 approximates pi/2; with k = 5 and diameters 10 and 16 this gives 5 * 26 * pi/2 =
         ' 204.29.
-        h = (k) * (CDbl(TextBox8.Text) + CDbl(TextBox9.Text)) * 22 / 14
+        h = k * (CDbl(TextBox8.Text) + CDbl(TextBox9.Text)) * 22 / 14
 
         i = h / 100
 
@@ -195,7 +195,7 @@ Partial Public Class rondenvolumen
         'Kugel Volumen
         '************ Berechnen der Variablen oberer Teil (linke Seite)
         Dim d As Double = CDbl(TextBox10.Text)
-        Dim spezw = (CDbl(TextBox27.Text))
+        Dim spezw = CDbl(TextBox27.Text)
         Label351.Text = Format(spezw, "####0.#")
         ' 22/28 approximates pi/4, so a is the circle area from diameter d; d = 10 gives 78.57.
         Dim a As Double = d * d * 22 / 28
@@ -253,7 +253,7 @@ Partial Public Class rondenvolumen
             Label281.Text = "0.00"
 
         End If
-        If (((Label40.Text = "leer"))) Then
+        If (Label40.Text = "leer") Then
             Label95.Text = "0.00"
             Label103.Text = "0.00"
             Label285.Text = "0.00"
@@ -281,15 +281,15 @@ Partial Public Class rondenvolumen
         n1 = CDbl(Label92.Text) + CDbl(Label93.Text) + CDbl(Label94.Text) + CDbl(Label95.Text) + CDbl(Label171.Text) + CDbl(Label297.Text)
         Label119.Text = Format(n1, "####0.00")
         'Flächen obere Seite
-        k1 = CDbl(Label100.Text) + (CDbl(Label101.Text)) + CDbl(Label102.Text) + CDbl(Label103.Text) + CDbl(Label173.Text) + CDbl(Label298.Text)
+        k1 = CDbl(Label100.Text) + CDbl(Label101.Text) + CDbl(Label102.Text) + CDbl(Label103.Text) + CDbl(Label173.Text) + CDbl(Label298.Text)
         Label120.Text = Format(k1, "####0.00")
 
 
         '' -----Gewichte mit beiden Rändern addieren
-        vg1 = CDbl(Label270.Text) + (CDbl(Label275.Text)) + CDbl(Label280.Text) + CDbl(Label285.Text) + CDbl(Label302.Text) + CDbl(Label290.Text)
+        vg1 = CDbl(Label270.Text) + CDbl(Label275.Text) + CDbl(Label280.Text) + CDbl(Label285.Text) + CDbl(Label302.Text) + CDbl(Label290.Text)
         Label311.Text = Format(vg1, "####0.00")
 
-        Dim vg2 As Double = CDbl(Label271.Text) + (CDbl(Label276.Text)) + CDbl(Label281.Text) + CDbl(Label286.Text) + CDbl(Label303.Text) + CDbl(Label291.Text)
+        Dim vg2 As Double = CDbl(Label271.Text) + CDbl(Label276.Text) + CDbl(Label281.Text) + CDbl(Label286.Text) + CDbl(Label303.Text) + CDbl(Label291.Text)
 
         Label312.Text = Format(vg2, "####0.00")
 
@@ -345,9 +345,9 @@ Partial Public Class rondenvolumen
 
             ' 28/22 approximates 4/pi, so n is the diameter of a disc with this value over
             ' thickness s1; 78.57 with s1 = 1 gives 10.
-            n = (Math.Sqrt(((CDbl(TextBox44.Text) * 28)) / (22 * s1)))
-            Label69.Text = Format((n), "###0.#")
-            Label76.Text = Format((n / 10), "###0.00")
+            n = Math.Sqrt(CDbl(TextBox44.Text) * 28 / (22 * s1))
+            Label69.Text = Format(n, "###0.#")
+            Label76.Text = Format(n / 10, "###0.00")
 
             Exit Sub
         End If
@@ -367,7 +367,7 @@ Partial Public Class rondenvolumen
             ' The 280 is 28 times 10, so n is scaled by 10 against Button8; v = 7.857, s = 1 gives
             ' n = 10 and Label131 shows 100.
             n = Math.Sqrt(v * 280 / (22 * s))
-            Label131.Text = Format((10 * n), "###0.#")
+            Label131.Text = Format(10 * n, "###0.#")
             Label133.Text = Format(n, "###0.00")
 
             Exit Sub
@@ -380,7 +380,7 @@ Partial Public Class rondenvolumen
 
         ' The prompt text is replaced by the computed total so that CDbl below receives a number.
         If TextBox11.Text = "Fläche in mm²" Then
-            TextBox11.Text = (Label116.Text)
+            TextBox11.Text = Label116.Text
         End If
         MsgBox("Bitte Flächenwert eingeben")
 
@@ -389,9 +389,9 @@ Partial Public Class rondenvolumen
 
             ' 28/22 approximates 4/pi, so n is the diameter of a circle with the entered area;
             ' 78.57 gives 10.
-            n = (Math.Sqrt(((CDbl(TextBox11.Text) * 28)) / ((22))))
-            Label70.Text = Format((n), "###0.#")
-            Label77.Text = Format((n / 10), "###0.00")
+            n = Math.Sqrt(CDbl(TextBox11.Text) * 28 / 22)
+            Label70.Text = Format(n, "###0.#")
+            Label77.Text = Format(n / 10, "###0.00")
 
             Exit Sub
 
@@ -402,7 +402,7 @@ Partial Public Class rondenvolumen
         ' Oberes Volumen zurück
         Dim v, s1, n As Double
 
-        If (CDbl(TextBox42.Text)) <= 0.001 Then
+        If CDbl(TextBox42.Text) <= 0.001 Then
             MsgBox("Bitte Blechdicke eingeben")
             Exit Sub
 
@@ -415,7 +415,7 @@ Partial Public Class rondenvolumen
         ' The prompt text is replaced by the summed volume from Button11 so that CDbl below
         ' receives a number.
         If TextBox12.Text = "Volumen in cm³" Then
-            TextBox12.Text = (Label122.Text)
+            TextBox12.Text = Label122.Text
         End If
 
         MsgBox("Bitte Volumenwert eingeben")
@@ -425,8 +425,8 @@ Partial Public Class rondenvolumen
 
             ' Same formula as Button12; v = 7.857, s1 = 1 gives n = 10 and Label71 shows 100.
             n = Math.Sqrt(v * 280 / (22 * s1))
-            Label71.Text = Format((10 * n), "###0.#")
-            Label78.Text = Format((n), "###0.00")
+            Label71.Text = Format(10 * n, "###0.#")
+            Label78.Text = Format(n, "###0.00")
 
             Exit Sub
 
@@ -445,9 +445,9 @@ Partial Public Class rondenvolumen
         d = CDbl(TextBox22.Text)
         ' Half of d is written to TextBox24, which Button14 reads as h, so this button runs first
         ' unless TextBox24 is filled by hand.
-        TextBox24.Text = Format((d / 2), "###0.#")
+        TextBox24.Text = Format(d / 2, "###0.#")
         a = d * d * 22 / 7
-        Label159.Text = Format((a), "###0.#")
+        Label159.Text = Format(a, "###0.#")
     End Sub
 
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
@@ -462,13 +462,13 @@ Partial Public Class rondenvolumen
         z = 44 * h * r / 7
         d = z / 100
 
-        Label162.Text = Format((z), "###0.#")
+        Label162.Text = Format(z, "###0.#")
         Label165.Text = Format(d, "###0.00")
 
         a = z * sw
         b = a / 1000
 
-        Label346.Text = Format((a), "###0.#")
+        Label346.Text = Format(a, "###0.#")
         Label347.Text = Format(b, "###0.00")
 
         ' These summary labels are the rim entries that Button11 adds into its totals.
@@ -480,7 +480,7 @@ Partial Public Class rondenvolumen
         Label168.Enabled = True
         ' For h = 5, r = 2 this gives sqrt(2 * 8) = 4. If r exceeds 2·h, the root is of a negative
         ' number, and Math.Sqrt returns NaN.
-        c = (Math.Sqrt(r * ((2 * h) - r)))
+        c = Math.Sqrt(r * (2 * h - r))
         Label168.Text = Format(c, "###0.00")
 
         '---Setzen Nulloption bestehende Mantelfläche
